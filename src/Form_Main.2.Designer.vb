@@ -1,0 +1,65 @@
+Partial Class Form_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Timer_Status As System.Windows.Forms.Timer
+    Friend WithEvents Button_Reset As System.Windows.Forms.Button
+    Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents Status As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Panel_RegOverview As System.Windows.Forms.Panel
+    Friend WithEvents Group_ControlRegs As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl_reg12 As System.Windows.Forms.Label
+    Friend WithEvents lbl_reg13 As System.Windows.Forms.Label
+    Friend WithEvents lbl_reg14 As System.Windows.Forms.Label
+    Friend WithEvents lbl_reg15 As System.Windows.Forms.Label
+    Friend WithEvents lbl_reg11 As System.Windows.Forms.Label
+    Friend WithEvents lbl_reg10 As System.Windows.Forms.Label
+    Friend WithEvents lbl_reg8 As System.Windows.Forms.Label
+    Friend WithEvents Group_StatusRegs As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl_reg7 As System.Windows.Forms.Label
+    Friend WithEvents lbl_reg6 As System.Windows.Forms.Label
+    Friend WithEvents lbl_reg5 As System.Windows.Forms.Label
+    Friend WithEvents lbl_reg4 As System.Windows.Forms.Label
+    Friend WithEvents lbl_reg1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_reg0 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Button_ReadFaults As System.Windows.Forms.Button
+    Friend WithEvents Button_Mute As System.Windows.Forms.Button
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeveloperToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LearnModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StartRecordingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StopRecordingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UserGuideToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents StatusStripLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Group_FaultRegs As System.Windows.Forms.GroupBox
+
+    Friend WithEvents reg10 As System.Windows.Forms.TextBox
+    Friend WithEvents reg8 As System.Windows.Forms.TextBox
+    Friend WithEvents reg7 As System.Windows.Forms.TextBox
+    Friend WithEvents reg6 As System.Windows.Forms.TextBox
+    Friend WithEvents reg5 As System.Windows.Forms.TextBox
+    Friend WithEvents reg4 As System.Windows.Forms.TextBox
+    Friend WithEvents reg1 As System.Windows.Forms.TextBox
+    Friend WithEvents reg0 As System.Windows.Forms.TextBox
+    Friend WithEvents reg15 As System.Windows.Forms.TextBox
+    Friend WithEvents reg14 As System.Windows.Forms.TextBox
+    Friend WithEvents reg13 As System.Windows.Forms.TextBox
+    Friend WithEvents reg12 As System.Windows.Forms.TextBox
+    Friend WithEvents reg11 As System.Windows.Forms.TextBox
+    Friend WithEvents Status_Ch1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Ch4 As System.Windows.Forms.Label
+    Friend WithEvents Label_Ch3 As System.Windows.Forms.Label
+    Friend WithEvents Label_Ch2 As System.Windows.Forms.Label
+End Class

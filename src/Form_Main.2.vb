@@ -1,0 +1,28 @@
+Imports USBtoI2C, System.Runtime.InteropServices, System.IO
+Partial Public Class Form_Main
+    Inherits System.Windows.Forms.Form
+
+#Region "Global Variables"
+
+#End Region
+#Region "Form Control"
+
+    Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
+        Dim WM_DEVICECHANGE As Integer = &H219
+        Try
+            ' Every device change, arrival or removal, reopens the adapter; the message's event
+            ' type is not checked.
+            If m.Msg = WM_DEVICECHANGE Then ' WM_DEVICECHANGE
+                OpenUSBtoI2C()
+            End If
+            ' If OpenUSBtoI2C throws, this is skipped and the base handler never sees that
+            ' message.
+            MyBase.WndProc(m)
+        Catch ex As Exception
+            MsgBox("Exception was thrown during the WndProc Sub. " & ex.ToString, MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+#End Region
+
+End Class
