@@ -23,10 +23,6 @@ Partial Public Class Form_Main
     ''' click.
     ''' </summary>
     Dim SelectedReg As Integer = 0
-    ''' <summary>
-    ''' The constructor copies this value into DevAddr before the first status read.
-    ''' </summary>
-    Const I2C_DevAddr_Master As Integer = 108
 
     '***************************************************************************
     'Primary Initialization

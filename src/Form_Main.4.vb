@@ -65,6 +65,68 @@ Partial Public Class Form_Main
     End Sub
 
     ''' <summary>
+    ''' Refreshes the Device Status panel from the register boxes. With ReadRegisters, registers
+    ''' 0-19 are first read again without logging, so the boxes and Regs_Old match the device.
+    ''' </summary>
+    Private Sub UpdateDeviceStatus(ByVal ReadRegisters As Boolean)
+        Dim Faults As New List(Of String)
+
+        If ReadRegisters And USB_Connected Then ReadI2CRegisters(0, 19)
+
+        Form_PopUpMsg.Visible = Not USB_Connected
+
+        If USB_Connected And I2C_Functional Then
+            'Channel bit i and i+4 of status registers 5-7
+            For Ch As Integer = 0 To 3
+                If RegBit(7, Ch) Then
+                    Status_Ch(Ch).Text = "Diag"
+                ElseIf RegBit(5, Ch) Then
+                    Status_Ch(Ch).Text = "Hi-Z"
+                ElseIf RegBit(5, Ch + 4) Then
+                    Status_Ch(Ch).Text = "Low-Low"
+                ElseIf RegBit(6, Ch + 4) Then
+                    Status_Ch(Ch).Text = "Mute"
+                ElseIf RegBit(6, Ch) Then
+                    Status_Ch(Ch).Text = "Play"
+                Else
+                    Status_Ch(Ch).Text = ""
+                End If
+            Next
+
+            For Bit As Integer = 0 To 7
+                If RegBit(0, Bit) Then Faults.Add(Device.RegisterDetailText(0, Bit))
+            Next
+            If Faults.Count = 0 Then
+                Status_Global.Text = "No faults"
+            Else
+                Status_Global.Text = String.Join(", ", Faults)
+            End If
+
+            If RegBit(4, 4) Then
+                Status_Temp.Text = Device.RegisterDetailText(4, 4)
+            ElseIf RegBit(4, 5) Or RegBit(4, 6) Or RegBit(4, 7) Then
+                Status_Temp.Text = Device.RegisterDetailText(4, 5)
+            Else
+                Status_Temp.Text = "OK"
+            End If
+
+            'Fsw bits 1-0: (00) 500kHz, (01) 417kHz, (10) 357kHz; (11) is listed nowhere
+            Status_Fsw.Text = {"500kHz", "417kHz", "357kHz", ""}(CInt(Val("&H" & Regs_Current(10).Text)) And 3)
+        Else
+            Status_Global.Text = ""
+            Status_Temp.Text = ""
+            Status_Fsw.Text = ""
+            For Ch As Integer = 0 To 3
+                Status_Ch(Ch).Text = ""
+            Next
+        End If
+    End Sub
+
+    Private Function RegBit(ByVal Reg As Integer, ByVal Bit As Integer) As Boolean
+        Return ((CInt(Val("&H" & Regs_Current(Reg).Text)) >> Bit) And 1) = 1
+    End Function
+
+    ''' <summary>
     ''' Both bounds are inclusive, and each register is a separate one-byte read. A start above the
     ''' end reads nothing. A failed read leaves that register's box unchanged.
     ''' </summary>
@@ -486,7 +548,7 @@ Partial Public Class Form_Main
                 DevAddr = I2C_DevAddr_Slave3
         End Select
 
-        LabelDevStatus.Text = "Device Status - " & sender.name.ToString.Substring(7, sender.name.ToString.Length - 7)
+        LabelDevStatus.Text = "Device Status - " & sender.name.ToString.Substring(5, sender.name.ToString.Length - 5)
         ' All registers of the newly selected device are read without logging.
         ReadI2CRegisters(0, 19)
 
@@ -502,8 +564,8 @@ Partial Public Class Form_Main
     Private Sub ToolbarUserGuide_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Tool_EVMUsersGuide.Click
         'EVM Users Guide
         '---------------
-        If Device.GUI_URL <> "" Then
-            System.Diagnostics.Process.Start(Device.GUI_URL)
+        If Device.UserGuide_URL <> "" Then
+            System.Diagnostics.Process.Start(Device.UserGuide_URL)
         End If
     End Sub
 
@@ -702,14 +764,14 @@ Partial Public Class Form_Main
     'Control Register Events
     '---------------------------
 
-    Private Sub ControlRegisterOverview_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles reg10.Click, reg10.Enter, reg8.Click, reg8.Enter, reg15.Click, reg15.Enter, _
+    Private Sub ControlRegisterOverview_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles reg10.Click, reg10.Enter, reg8.Click, reg8.Enter, reg9.Click, reg9.Enter, reg15.Click, reg15.Enter, _
     reg14.Click, reg14.Enter, reg13.Click, reg13.Enter, reg12.Click, reg12.Enter, reg11.Click, reg11.Enter
         sender.select(0, sender.text.length)
         ' The text on entry is kept so Leave can tell whether the value really changed.
         TempReg = sender.text
     End Sub
 
-    Private Sub ControlRegisterOverview_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles reg8.Leave, reg10.Leave, reg11.Leave, reg12.Leave, reg13.Leave, reg14.Leave, reg15.Leave, reg16.Leave
+    Private Sub ControlRegisterOverview_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles reg8.Leave, reg9.Leave, reg10.Leave, reg11.Leave, reg12.Leave, reg13.Leave, reg14.Leave, reg15.Leave, reg16.Leave
         ' Apply and Cancel are enabled only for a valid, changed value. They are never disabled
         ' here.
         If ValidateControlRegister(sender, e) And (sender.text <> TempReg) Then
@@ -732,7 +794,7 @@ Partial Public Class Form_Main
 
     End Function
 
-    Private Sub ControlRegisterOverview_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles reg8.TextChanged, reg10.TextChanged, reg11.TextChanged, reg12.TextChanged, reg13.TextChanged, reg14.TextChanged, reg15.TextChanged
+    Private Sub ControlRegisterOverview_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles reg8.TextChanged, reg9.TextChanged, reg10.TextChanged, reg11.TextChanged, reg12.TextChanged, reg13.TextChanged, reg14.TextChanged, reg15.TextChanged
         ' Processes change in contents of control registers
 
         Dim eMouse As System.Windows.Forms.MouseEventArgs
@@ -759,7 +821,7 @@ Partial Public Class Form_Main
     End Sub
 
     Private Sub RegisterOverview_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles reg0.MouseClick, reg1.MouseClick, reg2.MouseClick, _
-    reg3.MouseClick, reg4.MouseClick, reg5.MouseClick, reg6.MouseClick, reg7.MouseClick, reg8.MouseClick, reg10.MouseClick, reg11.MouseClick, _
+    reg3.MouseClick, reg4.MouseClick, reg5.MouseClick, reg6.MouseClick, reg7.MouseClick, reg8.MouseClick, reg9.MouseClick, reg10.MouseClick, reg11.MouseClick, _
     reg12.MouseClick, reg13.MouseClick, reg14.MouseClick, reg15.MouseClick, reg16.MouseClick, reg17.MouseClick, reg18.MouseClick, reg19.MouseClick, _
     lbl_reg0.MouseClick, lbl_reg1.MouseClick, lbl_reg2.MouseClick, _
     lbl_reg3.MouseClick, lbl_reg4.MouseClick, lbl_reg5.MouseClick, lbl_reg6.MouseClick, lbl_reg7.MouseClick, lbl_reg8.MouseClick, lbl_reg9.MouseClick, _

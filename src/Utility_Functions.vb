@@ -144,4 +144,18 @@ Module Utility_Functions
         Return ValidIntegerTextEntry(new_input, min, max, LockToLimits)
     End Function
 
+    ''' <summary>
+    ''' Finds the controls named Prefix &amp; (FirstIndex + i), i = 0 to Count - 1, anywhere inside
+    ''' Parent, and returns them in that order as an array of their own type.
+    ''' </summary>
+    Function ControlArray(ByVal Parent As Control, ByVal Prefix As String, ByVal Count As Integer, ByVal FirstIndex As Integer) As Array
+        Dim Found As Array = Nothing
+        For lcv As Integer = 0 To Count - 1
+            Dim Ctl As Control = Parent.Controls.Find(Prefix & (FirstIndex + lcv), True)(0)
+            If Found Is Nothing Then Found = Array.CreateInstance(Ctl.GetType(), Count)
+            Found.SetValue(Ctl, lcv)
+        Next
+        Return Found
+    End Function
+
 End Module
