@@ -50,7 +50,14 @@ Public MustInherit Class FormMainTest
         Raise(Box, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
     End Sub
 
+    ''' <summary>The subaddresses of the reads ("R") or writes ("W") in the I2C log, in order.</summary>
+    Protected Function Logged(ByVal ReadOrWrite As String) As Integer()
+        Return (From Line In Main.Text_I2C.Lines Where Line.StartsWith(ReadOrWrite & " 0x")
+                Select Convert.ToInt32(Line.Substring(4, Line.IndexOf(" -") - 4), 16)).ToArray()
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
+        TAS54x4B_GUI.My.MyProject.Forms.Form_Dialog = Nothing
         TAS54x4B_GUI.My.MyProject.Forms.Form_Help = Nothing
         TAS54x4B_GUI.My.MyProject.Forms.Form_PopUpMsg = Nothing
         TAS54x4B_GUI.My.MyProject.Forms.Form_Main = Nothing
