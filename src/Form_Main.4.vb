@@ -111,7 +111,7 @@ Partial Public Class Form_Main
             End If
 
             'Fsw bits 1-0: (00) 500kHz, (01) 417kHz, (10) 357kHz; (11) is listed nowhere
-            Status_Fsw.Text = {"500kHz", "417kHz", "357kHz", ""}(CInt(Val("&H" & Regs_Current(10).Text)) And 3)
+            Status_Fsw.Text = {"500kHz", "417kHz", "357kHz", ""}(RegValue(10) And 3)
         Else
             Status_Global.Text = ""
             Status_Temp.Text = ""
@@ -122,8 +122,12 @@ Partial Public Class Form_Main
         End If
     End Sub
 
+    Private Function RegValue(ByVal Reg As Integer) As Integer
+        Return CInt(Val("&H" & Regs_Current(Reg).Text))
+    End Function
+
     Private Function RegBit(ByVal Reg As Integer, ByVal Bit As Integer) As Boolean
-        Return ((CInt(Val("&H" & Regs_Current(Reg).Text)) >> Bit) And 1) = 1
+        Return ((RegValue(Reg) >> Bit) And 1) = 1
     End Function
 
     ''' <summary>
