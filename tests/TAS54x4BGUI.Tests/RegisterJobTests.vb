@@ -150,9 +150,6 @@ Public Class ReadMenuTests
             Assert.Equal("** " & Item.Item2 & " **", Main.Text_I2C.Lines(0))
             Assert.Equal(Item.Item3, Logged("R"))
         Next
-        Adapter.Memory(Master, 19) = &H13
-        Main.Button_ReadFaults.PerformClick()
-        Assert.Equal("13", Main.reg19.Text)
     End Sub
 
     <Fact>

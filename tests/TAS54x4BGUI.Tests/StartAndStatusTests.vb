@@ -54,8 +54,10 @@ Public Class DeviceStatusTests
     Public Sub ReadFaultsNamesTheFaultsOfRegisterZero()
         Assert.Equal("No faults", Main.Status_Global.Text)
         Adapter.Memory(Master, 0) = &H5
+        Adapter.Memory(Master, 19) = &H13
         Main.Button_ReadFaults.PerformClick()
         Assert.Equal("Over Temperature Warning, Over Current Shutdown", Main.Status_Global.Text)
+        Assert.Equal("13", Main.reg19.Text)
     End Sub
 
     <Fact>
