@@ -10,14 +10,13 @@ Partial Public Class Form_Main
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         Dim WM_DEVICECHANGE As Integer = &H219
         Try
+            ' The base handler sees every message first, so it still does when OpenUSBtoI2C throws.
+            MyBase.WndProc(m)
             ' Every device change, arrival or removal, reopens the adapter; the message's event
             ' type is not checked.
             If m.Msg = WM_DEVICECHANGE Then ' WM_DEVICECHANGE
                 OpenUSBtoI2C()
             End If
-            ' If OpenUSBtoI2C throws, this is skipped and the base handler never sees that
-            ' message.
-            MyBase.WndProc(m)
         Catch ex As Exception
             MsgBox("Exception was thrown during the WndProc Sub. " & ex.ToString, MsgBoxStyle.Critical)
         End Try

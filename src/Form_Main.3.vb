@@ -470,7 +470,7 @@ Partial Public Class Form_Main
         RegisterDetailTextTAS5414C(9, 7) = "Set Channel 4 Current Limit (0 - Level 1, 1 - Level 2)"
         RegisterDetailTextTAS5414C(10, 0) = "Fsw Bit 0"
         RegisterDetailTextTAS5414C(10, 1) = "Fsw Bit 1: (01) - 417kHz, (00) - 500kHz, (10) 357kHz"
-        RegisterDetailTextTAS5414C(10, 2) = "Clip_OTW pin bit 0: (00) - reports Clip Detect only, (10) - reports OTW only, (11) Clip and OTW"
+        RegisterDetailTextTAS5414C(10, 2) = "Clip_OTW pin bit 0: (01) - reports Clip Detect only, (10) - reports OTW only, (11) Clip and OTW"
         RegisterDetailTextTAS5414C(10, 3) = "Clip_OTW pin bit 1: (00) - reports Tweeter Detection only"
         RegisterDetailTextTAS5414C(10, 4) = "Hardstop All Channels (Hi-Z, no ramp)"
         RegisterDetailTextTAS5414C(10, 5) = "180 degree phase between adjacent channels set"

@@ -277,9 +277,9 @@ Partial Public Class Form_Main
         '         field describing action being logged
 
         If I2C_Data(0) < 16 Then
-            Text_I2C.Text = Text_I2C.Text & I2CR_W & " 0x0" & Hex(SubAddr) & " - 0x0" & Hex(I2C_Data(0))
+            Text_I2C.Text = Text_I2C.Text & I2CR_W & " 0x" & Hex(SubAddr).PadLeft(2, "0"c) & " - 0x0" & Hex(I2C_Data(0))
         Else
-            Text_I2C.Text = Text_I2C.Text & I2CR_W & " 0x0" & Hex(SubAddr) & " - 0x" & Hex(I2C_Data(0))
+            Text_I2C.Text = Text_I2C.Text & I2CR_W & " 0x" & Hex(SubAddr).PadLeft(2, "0"c) & " - 0x" & Hex(I2C_Data(0))
         End If
 
         If Tool_ShowComments.Checked And I2C_Comment <> "" Then
@@ -481,14 +481,14 @@ Partial Public Class Form_Main
         ' Read 0x07 and loop until it reads 0
         I2cReadByte(7, True, "' Wait for Diagnostics to Finish")
         LogI2CText("     Read 0x07 in a loop")
-        ' The loop ends only when a read of register 7 returns 0, so the read of 7 must stay the
+        ' The loop ends when a read of register 7 returns 0 or fails, so the read of 7 must stay the
         ' last transfer before this check. The read of 5 also lands in I2C_Data(0) and is
         ' overwritten by it. A failed read leaves the previous byte in place.
         While I2C_Data(0) <> 0
             I2cReadByte(5, False)
             UpdateRegister(5)
 
-            I2cReadByte(7, False)
+            If Not I2cReadByte(7, False) Then Exit While
             LogI2CText(".")
             Thread.Sleep(100)
 
@@ -721,9 +721,8 @@ Partial Public Class Form_Main
     Private Sub Tool_ReadRevisionRegister_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Tool_ReadRevisionRegister.Click
         'Read Revision Register, display in comment window
         '-------------------------------------------------
-        I2cReadByte(21, False)
-        ' Any byte not listed here is reported as undetermined.
-        Select Case I2C_Data(0)
+        ' Any byte not listed here, or a failed read, is reported as undetermined.
+        Select Case If(I2cReadByte(21, False), I2C_Data(0), -1)
             Case &H41
                 LogI2CTitle("Revision B1- May 2010")
             Case &H42
@@ -769,7 +768,7 @@ Partial Public Class Form_Main
     '---------------------------
 
     Private Sub ControlRegisterOverview_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles reg10.Click, reg10.Enter, reg8.Click, reg8.Enter, reg9.Click, reg9.Enter, reg15.Click, reg15.Enter, _
-    reg14.Click, reg14.Enter, reg13.Click, reg13.Enter, reg12.Click, reg12.Enter, reg11.Click, reg11.Enter
+    reg14.Click, reg14.Enter, reg13.Click, reg13.Enter, reg12.Click, reg12.Enter, reg11.Click, reg11.Enter, reg16.Click, reg16.Enter
         sender.select(0, sender.text.length)
         ' The text on entry is kept so Leave can tell whether the value really changed.
         TempReg = sender.text

@@ -1115,6 +1115,7 @@ Partial Class Form_Main
         Me.Status_Ch3.ForeColor = System.Drawing.Color.Lime
         Me.Status_Ch3.Location = New System.Drawing.Point(95, 81)
         Me.Status_Ch3.Name = "Status_Ch3"
+        Me.Status_Ch3.ReadOnly = True
         Me.Status_Ch3.Size = New System.Drawing.Size(150, 13)
         Me.Status_Ch3.TabIndex = 30
         Me.Status_Ch3.TabStop = False

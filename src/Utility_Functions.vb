@@ -140,8 +140,10 @@ Module Utility_Functions
 
     Function ValidHexTextEntry(ByRef Input As String, min As Integer, max As Integer, Optional LockToLimits As Boolean = True) As Boolean
         ' The &H prefix makes IsNumeric and CInt read the text as hex, so "FF" is checked as 255.
+        ' A limit locked in comes back as decimal text and is handed back to Input as hex.
         Dim new_input = "&H" & Input
-        Return ValidIntegerTextEntry(new_input, min, max, LockToLimits)
+        ValidHexTextEntry = ValidIntegerTextEntry(new_input, min, max, LockToLimits)
+        If new_input <> "&H" & Input Then Input = Hex(CInt(new_input))
     End Function
 
     ''' <summary>

@@ -28,7 +28,7 @@ Public Class OutputControlTests
     End Sub
 
     <Fact>
-    Public Sub LoadDiagReadsRegister7UntilItReadsZero()
+    Public Sub LoadDiagReadsRegister7UntilItReadsZeroOrFails()
         Adapter.Memory(Master, 7) = &HF
         Main.Text_I2C.Text = ""
         Using Finish = Threading.Tasks.Task.Delay(300).ContinueWith(Sub() Adapter.Memory(Master, 7) = 0)
@@ -39,6 +39,17 @@ Public Class OutputControlTests
         Assert.Contains("Diagnostics Finished", Main.Text_I2C.Text)
         Assert.Contains(".", Main.Text_I2C.Text.Substring(Main.Text_I2C.Text.IndexOf("in a loop")))
         Assert.Equal("00", Main.reg7.Text)
+
+        ' A device that stops answering ends the loop at once; plugging it back in after 3 s only
+        ' frees a loop that would wait on.
+        Adapter.Plugged = False
+        Using Replug As New Threading.CancellationTokenSource
+            Threading.Tasks.Task.Delay(3000, Replug.Token).ContinueWith(Sub() Adapter.Plugged = True,
+                                                                        Threading.Tasks.TaskContinuationOptions.OnlyOnRanToCompletion)
+            Main.Button_LoadDiag.PerformClick()
+            Replug.Cancel()
+        End Using
+        Assert.False(Adapter.Plugged)
     End Sub
 End Class
 
@@ -60,11 +71,11 @@ Public Class I2CLogTests
         Main.Text_I2C.Text = ""
         Main.Tool_ReadControlRegisters.PerformClick()
         Main.Tool_XtalkEnhance.PerformClick()
-        Assert.Equal({"W 0x010 - 0x05", ""}, Main.Text_I2C.Lines)
+        Assert.Equal({"W 0x10 - 0x05", ""}, Main.Text_I2C.Lines)
 
         Main.Tool_ShowI2CWrites.PerformClick()
         Main.Tool_XtalkEnhance.PerformClick()
-        Assert.Equal({"W 0x010 - 0x05", ""}, Main.Text_I2C.Lines)
+        Assert.Equal({"W 0x10 - 0x05", ""}, Main.Text_I2C.Lines)
 
         Main.Tool_ClearI2CLog.PerformClick()
         Assert.Equal("", Main.Text_I2C.Text)

@@ -180,7 +180,7 @@ Public Class UtilityFunctionTests
     End Sub
 
     <Fact>
-    Public Sub ValidIntegerTextEntryLocksToItsLimits()
+    Public Sub TextEntriesLockToTheirLimits()
         Dim Entry = "300"
         Assert.False(Utility_Functions.ValidIntegerTextEntry(Entry, 0, 255))
         Assert.Equal("255", Entry)
@@ -190,5 +190,8 @@ Public Class UtilityFunctionTests
         Entry = "200"
         Assert.True(Utility_Functions.ValidIntegerTextEntry(Entry, 200, 5000))
         Assert.False(Utility_Functions.ValidIntegerTextEntry("abc", 0, 255))
+        Entry = "1FF"
+        Assert.False(Utility_Functions.ValidHexTextEntry(Entry, 0, 255))
+        Assert.Equal("FF", Entry)
     End Sub
 End Class
