@@ -476,7 +476,7 @@ Partial Public Class Form_Main
         End If
 
         ' allow time for diagnostic to complete
-        System.Threading.Thread.Sleep(NumRegisters)
+        System.Threading.Thread.Sleep(20)
 
         ' Read 0x07 and loop until it reads 0
         I2cReadByte(7, True, "' Wait for Diagnostics to Finish")
@@ -606,9 +606,9 @@ Partial Public Class Form_Main
         '------------------------------------------
         If Tool_LogEnabled.Checked Then
             Text_I2C.Text = ""
-            ' The width grows in NumRegisters-pixel steps, and the check below snaps it to exactly
-            ' 950 when the step overshoots or the loop is skipped.
-            For lcv = Me.Width To 950 Step NumRegisters
+            ' The width grows in 20-pixel steps, and the check below snaps it to exactly 950 when
+            ' the step overshoots or the loop is skipped.
+            For lcv = Me.Width To 950 Step 20
                 Me.Width = lcv
                 Me.Update()
             Next
