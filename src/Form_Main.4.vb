@@ -399,8 +399,7 @@ Partial Public Class Form_Main
 
         End Select
 
-        'Convert to hex, and write
-        I2cWriteByte(12, "&H" & Hex(writeByte), "' Un-Mute", True)
+        I2cWriteByte(12, writeByte, "' Un-Mute", True)
 
         UpdateDeviceStatus(True)
 
