@@ -530,13 +530,13 @@ Partial Public Class Form_Main
         '--------------------
         Select Case DevAddr
             ' The menu item for the current address is unchecked before DevAddr changes.
-            Case &H6C
+            Case I2C_DevAddr_Master
                 Tool_Master.Checked = False
-            Case &H6D
+            Case I2C_DevAddr_Slave1
                 Tool_Slave1.Checked = False
-            Case &H6E
+            Case I2C_DevAddr_Slave2
                 Tool_Slave2.Checked = False
-            Case &H6F
+            Case I2C_DevAddr_Slave3
                 Tool_Slave3.Checked = False
         End Select
 
