@@ -601,8 +601,7 @@ Partial Public Class Form_Main
         ' This is a synthetic left click: one click at (1,1) with delta 1. It is passed with reg0
         ' as sender, so the same handler that serves user clicks selects register 0 at startup,
         ' matching SelectedReg's initial 0.
-        Dim blah As MouseEventArgs = New MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, 1, 1, 1)
-        RegisterOverview_MouseClick(reg0, blah)
+        RegisterOverview_MouseClick(reg0, New MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, 1, 1, 1))
 
      End Sub
 

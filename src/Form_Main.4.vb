@@ -799,8 +799,6 @@ Partial Public Class Form_Main
     Private Sub ControlRegisterOverview_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles reg8.TextChanged, reg9.TextChanged, reg10.TextChanged, reg11.TextChanged, reg12.TextChanged, reg13.TextChanged, reg14.TextChanged, reg15.TextChanged
         ' Processes change in contents of control registers
 
-        Dim eMouse As System.Windows.Forms.MouseEventArgs
-
         ' Continue if the form has completed initialization and the data written into the Register is hex
         '------------------------------------------------------------------------------------------------
         If Initialized And Utility_Functions.StringIsHex(sender.text) Then
@@ -808,9 +806,8 @@ Partial Public Class Form_Main
             ' Create a mouseclick event in the designated control register as determined by the register window
             ' that has changed
             '----------------------------------------------------------------------------------------------------
-            eMouse = New System.Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, 1, 1, 1)
             ' A synthetic left click refreshes the bit-detail panel for the edited register.
-            RegisterOverview_MouseClick(sender, eMouse)
+            RegisterOverview_MouseClick(sender, New System.Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, 1, 1, 1))
             ' Two-character text goes straight through the Leave check. Any other length disables
             ' Apply and Cancel until corrected.
             If sender.text.ToString.Length = 2 Then
