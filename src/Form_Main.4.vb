@@ -551,7 +551,7 @@ Partial Public Class Form_Main
                 DevAddr = I2C_DevAddr_Slave3
         End Select
 
-        LabelDevStatus.Text = "Device Status - " & sender.name.ToString.Substring(5, sender.name.ToString.Length - 5)
+        LabelDevStatus.Text = "Device Status - " & sender.name.Substring(5)
         ' All registers of the newly selected device are read without logging.
         ReadI2CRegisters(0, 19)
 
@@ -786,7 +786,7 @@ Partial Public Class Form_Main
 
         ' A value needs exactly two hex characters, so "A" is rejected. Before Initialized every
         ' value fails.
-        If Initialized And sender.text.ToString.Length = 2 AndAlso Utility_Functions.StringIsHex(sender.text) Then
+        If Initialized And sender.text.Length = 2 AndAlso Utility_Functions.StringIsHex(sender.text) Then
             ValidateControlRegister = True
         Else
             Me.ActiveControl = sender
@@ -810,7 +810,7 @@ Partial Public Class Form_Main
             RegisterOverview_MouseClick(sender, New System.Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 1, 1, 1, 1))
             ' Two-character text goes straight through the Leave check. Any other length disables
             ' Apply and Cancel until corrected.
-            If sender.text.ToString.Length = 2 Then
+            If sender.text.Length = 2 Then
                 ControlRegisterOverview_Leave(sender, e)
             Else
                 Apply_Ctl_Changes.Enabled = False
@@ -840,9 +840,9 @@ Partial Public Class Form_Main
             ' Box names are "regN" (under 6 characters) and labels "lbl_regN" (7-character
             ' prefix). For example, "reg5" gives 5 and "lbl_reg12" gives 12. A box name of 6 or
             ' more characters would be parsed as a label.
-            SelectedReg = CInt(Val(sender.name.ToString.Substring(3)))
+            SelectedReg = CInt(Val(sender.name.Substring(3)))
         Else
-            SelectedReg = CInt(Val(sender.name.ToString.Substring(7)))
+            SelectedReg = CInt(Val(sender.name.Substring(7)))
         End If
         ' describe the register type
         Select Case SelectedReg
