@@ -770,13 +770,13 @@ Partial Public Class Form_Main
     reg14.Click, reg14.Enter, reg13.Click, reg13.Enter, reg12.Click, reg12.Enter, reg11.Click, reg11.Enter, reg16.Click, reg16.Enter
         sender.select(0, sender.text.length)
         ' The text on entry is kept so Leave can tell whether the value really changed.
-        TempReg = sender.text
+        RegTextOnEnter = sender.text
     End Sub
 
     Private Sub ControlRegisterOverview_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles reg8.Leave, reg9.Leave, reg10.Leave, reg11.Leave, reg12.Leave, reg13.Leave, reg14.Leave, reg15.Leave, reg16.Leave
         ' Apply and Cancel are enabled only for a valid, changed value. They are never disabled
         ' here.
-        If ValidateControlRegister(sender, e) And (sender.text <> TempReg) Then
+        If ValidateControlRegister(sender, e) And (sender.text <> RegTextOnEnter) Then
             Apply_Ctl_Changes.Enabled = True
             Cancel_Ctl_Changes.Enabled = True
         End If
@@ -832,7 +832,7 @@ Partial Public Class Form_Main
 
         Dim DetailString As String = ""
         Dim bString As String = ""
-        Dim Temp As String = ""
+        Dim Access As String = ""
 
         ' First, determine which register was selected.  Register boxes are named regN and their labels
         ' lbl_regN, so the register number starts after the prefix.  Handle both possibilities
@@ -848,16 +848,16 @@ Partial Public Class Form_Main
         Select Case SelectedReg
             Case 0, 1, 19 'Fault Registers
                 DetailString = "Fault Register "
-                Temp = "Read-Only"
+                Access = "Read-Only"
             Case 2, 3 'Diagnostic Registers
                 DetailString = "Diagnostic Register "
-                Temp = "Read-Only"
+                Access = "Read-Only"
             Case 4, 5, 6, 7 'Status Registers
                 DetailString = "Status Register "
-                Temp = "Read-Only"
+                Access = "Read-Only"
             Case 8, 9, 10, 11, 12, 13, 14, 15, 16 'Control Registers
                 DetailString = "Control Register "
-                Temp = "Read/Write"
+                Access = "Read/Write"
         End Select
 
         ' Addresses below 16 get a leading zero, so 10 shows as 0x0A.
@@ -867,7 +867,7 @@ Partial Public Class Form_Main
             DetailString = DetailString & " (0x"
         End If
 
-        Reg_Detail_Frame.Text = DetailString & Hex(SelectedReg) & ", " & Temp & ")"
+        Reg_Detail_Frame.Text = DetailString & Hex(SelectedReg) & ", " & Access & ")"
 
         ' Update bit-field details text
         '-------------------------------
@@ -962,9 +962,9 @@ Partial Public Class Form_Main
     End Sub
 
     ''' <summary>
-    ''' The value comes from I2C_Data(0), so this must run right after the read of register lcv.
+    ''' The value comes from I2C_Data(0), so this must run right after the read of register Reg.
     ''' </summary>
-    Private Sub UpdateRegister(ByVal lcv As Integer)
+    Private Sub UpdateRegister(ByVal Reg As Integer)
         Dim ToHex As String
         If I2C_Data(0) < 16 Then
             ToHex = "0" & Hex(I2C_Data(0))
@@ -973,14 +973,14 @@ Partial Public Class Form_Main
         End If
 
         If I2C_Functional Then
-            Regs_Current(lcv).Text = ToHex
+            Regs_Current(Reg).Text = ToHex
         Else
             ' A blank box marks a register whose value is unknown because I2C is not working.
-            Regs_Current(lcv).Text = ""
+            Regs_Current(Reg).Text = ""
         End If
 
         ' Copy everything back to the Old history register buffer, since this is a read that overwrites reference with most recent state of device
-        Regs_Old(lcv) = Regs_Current(lcv).Text
+        Regs_Old(Reg) = Regs_Current(Reg).Text
     End Sub
 
 End Class

@@ -54,7 +54,7 @@ Partial Public Class Form_Main
     ''' explicitly marked.
     ''' </summary>
     Private AllRegsValid As Boolean
-    Private TempReg As String
+    Private RegTextOnEnter As String
     ''' <summary>
     ''' There are three separate two-dimensional tables, one per named chip, and each is Nothing
     ''' until allocated. Code reading one of them must pick the table for the current device and
