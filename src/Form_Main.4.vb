@@ -195,7 +195,7 @@ Partial Public Class Form_Main
         End If
 
         ' Only the exact status string "success" counts as a good read.
-        Comment = myUSBtoI2C.ReadIICData(DevAddr, SubAddr, 1, I2C_Data)
+        Comment = myUSBtoI2C.ReadIICData(DevAddr, SubAddr, OneByte, I2C_Data)
 
         If Comment = "success" Then
             I2C_Read = True
@@ -244,7 +244,7 @@ Partial Public Class Form_Main
         End If
 
         I2C_Data(0) = Value
-        Comment = myUSBtoI2C.WriteIICData(DevAddr, SubAddr, 1, I2C_Data)
+        Comment = myUSBtoI2C.WriteIICData(DevAddr, SubAddr, OneByte, I2C_Data)
 
         ' A write whose comment is exactly "' Device Reset" counts as successful whatever the
         ' adapter returns. Changing that text in Button_Reset_Click changes how a reset is
